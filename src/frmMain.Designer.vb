@@ -22,6 +22,7 @@ Partial Class frmMain
         Me.MenuStrip1 = New System.Windows.Forms.MenuStrip
         Me.MenuFile = New System.Windows.Forms.ToolStripMenuItem
         Me.MenuOpen = New System.Windows.Forms.ToolStripMenuItem
+        Me.MenuRename = New System.Windows.Forms.ToolStripMenuItem
         Me.MenuExit = New System.Windows.Forms.ToolStripMenuItem
         Me.ListFile = New System.Windows.Forms.ListBox
         Me.FolderBrowserDialog1 = New System.Windows.Forms.FolderBrowserDialog
@@ -38,7 +39,7 @@ Partial Class frmMain
         '
         'MenuFile
         '
-        Me.MenuFile.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.MenuOpen, Me.MenuExit})
+        Me.MenuFile.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.MenuOpen, Me.MenuRename, Me.MenuExit})
         Me.MenuFile.Name = "MenuFile"
         Me.MenuFile.Text = "ファイル(&F)"
         '
@@ -46,6 +47,11 @@ Partial Class frmMain
         '
         Me.MenuOpen.Name = "MenuOpen"
         Me.MenuOpen.Text = "フォルダを開く(&O)..."
+        '
+        'MenuRename
+        '
+        Me.MenuRename.Name = "MenuRename"
+        Me.MenuRename.Text = "名前の変更(&R)..."
         '
         'MenuExit
         '
@@ -84,6 +90,7 @@ Partial Class frmMain
     Friend WithEvents MenuStrip1 As System.Windows.Forms.MenuStrip
     Friend WithEvents MenuFile As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents MenuOpen As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MenuRename As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents MenuExit As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ListFile As System.Windows.Forms.ListBox
     Friend WithEvents FolderBrowserDialog1 As System.Windows.Forms.FolderBrowserDialog

@@ -30,6 +30,31 @@ Public Class frmMain
         End If
     End Sub
 
+    '選択しているファイルの名前を変更する
+    Private Sub MenuRename_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuRename.Click
+        Dim dlg As InpNameDlg
+        Dim strName As String       '変更前の名前
+
+        If ListFile.SelectedIndex = -1 Then Exit Sub
+        strName = ListFile.SelectedItem
+
+        dlg = New InpNameDlg
+        dlg.m_Info1 = "新しい名前を入力してください"
+        dlg.m_Info2 = "変更前の名前: " & strName
+        dlg.m_Name = strName
+        dlg.SetData()
+
+        If dlg.ShowDialog(Me) = DialogResult.OK Then
+            Try
+                Rename(IO.Path.Combine(m_strExDir, strName), IO.Path.Combine(m_strExDir, dlg.m_Name))
+            Catch ex As Exception
+                MsgBox(ex.Message, MsgBoxStyle.Exclamation, "警告")
+            End Try
+            ShowFileList()
+        End If
+        dlg.Dispose()
+    End Sub
+
     Private Sub MenuExit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuExit.Click
         Me.Close()
     End Sub

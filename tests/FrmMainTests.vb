@@ -1,15 +1,5 @@
 Public Class FrmMainTests
 
-    '一時フォルダを作り、指定したファイルを置く
-    Friend Shared Function MakeDir(ByVal ParamArray files() As String) As String
-        Dim dir As String = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())
-        Directory.CreateDirectory(dir)
-        For Each f As String In files
-            File.WriteAllText(Path.Combine(dir, f), f)
-        Next
-        Return dir
-    End Function
-
     <Fact>
     Public Sub ListsTheFilesOfTheDisplayedFolder()
         Dim dir As String = MakeDir("a.txt", "b.txt")
@@ -19,6 +9,35 @@ Public Class FrmMainTests
             frm.ShowFileList()
             Assert.Equal(New Object() {"a.txt", "b.txt"}, frm.ListFile.Items.Cast(Of Object)())
             Assert.Equal(dir, frm.Text)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub RenamesTheSelectedFile()
+        Dim dir As String = MakeDir("a.txt", "b.txt")
+        Using frm As New frmMain()
+            frm.Show()
+            frm.m_strExDir = dir
+            frm.ShowFileList()
+            'ダイアログには c.txt と答え、警告は閉じる
+            Dim reply As Action(Of Form) = Sub(dlg)
+                                               If TypeOf dlg Is InpNameDlg Then
+                                                   CType(dlg, InpNameDlg).TextName.Text = "c.txt"
+                                                   CType(dlg, InpNameDlg).BtnOk.PerformClick()
+                                               Else
+                                                   dlg.Close()
+                                               End If
+                                           End Sub
+            frm.ListFile.SelectedItem = "a.txt"
+            Assert.Equal(1, Answer(frm, AddressOf frm.MenuRename.PerformClick, reply))
+            Assert.Equal("a.txt", File.ReadAllText(Path.Combine(dir, "c.txt")))
+            Assert.Equal(New Object() {"b.txt", "c.txt"}, frm.ListFile.Items.Cast(Of Object)())
+
+            'すでにある名前は拒否され、何も変わらない
+            frm.ListFile.SelectedItem = "b.txt"
+            Assert.Equal(2, Answer(frm, AddressOf frm.MenuRename.PerformClick, reply))
+            Assert.Equal("b.txt", File.ReadAllText(Path.Combine(dir, "b.txt")))
+            Assert.Equal("a.txt", File.ReadAllText(Path.Combine(dir, "c.txt")))
         End Using
     End Sub
 
