@@ -24,6 +24,8 @@ Partial Class frmMain
         Me.MenuOpen = New System.Windows.Forms.ToolStripMenuItem
         Me.MenuRename = New System.Windows.Forms.ToolStripMenuItem
         Me.MenuExit = New System.Windows.Forms.ToolStripMenuItem
+        Me.MenuView = New System.Windows.Forms.ToolStripMenuItem
+        Me.MenuViewOpt = New System.Windows.Forms.ToolStripMenuItem
         Me.ListFile = New System.Windows.Forms.ListBox
         Me.FolderBrowserDialog1 = New System.Windows.Forms.FolderBrowserDialog
         Me.MenuStrip1.SuspendLayout()
@@ -31,7 +33,7 @@ Partial Class frmMain
         '
         'MenuStrip1
         '
-        Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.MenuFile})
+        Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.MenuFile, Me.MenuView})
         Me.MenuStrip1.Location = New System.Drawing.Point(0, 0)
         Me.MenuStrip1.Name = "MenuStrip1"
         Me.MenuStrip1.Size = New System.Drawing.Size(480, 24)
@@ -57,6 +59,17 @@ Partial Class frmMain
         '
         Me.MenuExit.Name = "MenuExit"
         Me.MenuExit.Text = "終了(&X)"
+        '
+        'MenuView
+        '
+        Me.MenuView.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.MenuViewOpt})
+        Me.MenuView.Name = "MenuView"
+        Me.MenuView.Text = "表示(&V)"
+        '
+        'MenuViewOpt
+        '
+        Me.MenuViewOpt.Name = "MenuViewOpt"
+        Me.MenuViewOpt.Text = "表示設定(&S)..."
         '
         'ListFile
         '
@@ -92,6 +105,8 @@ Partial Class frmMain
     Friend WithEvents MenuOpen As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents MenuRename As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents MenuExit As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MenuView As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MenuViewOpt As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ListFile As System.Windows.Forms.ListBox
     Friend WithEvents FolderBrowserDialog1 As System.Windows.Forms.FolderBrowserDialog
 End Class

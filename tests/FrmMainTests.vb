@@ -41,4 +41,31 @@ Public Class FrmMainTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub ViewOptionsListSubfoldersAndSetTheStartupFolder()
+        Dim dir As String = MakeDir("a.txt")
+        Directory.CreateDirectory(Path.Combine(dir, "sub"))
+        Using frm As New frmMain()
+            frm.Show()
+            frm.m_strExDir = dir
+            frm.ShowFileList()
+            Assert.Equal(New Object() {"a.txt"}, frm.ListFile.Items.Cast(Of Object)())
+            Assert.Equal(1, Answer(frm, AddressOf frm.MenuViewOpt.PerformClick,
+                                   Sub(dlg)
+                                       Dim opt As ViewOptDlg = dlg
+                                       opt.ChkShowFolder.Checked = True
+                                       opt.ChkDefaultExDir.Checked = True
+                                       ClickLink(opt.LinkCurDir)
+                                       opt.BtnOk.PerformClick()
+                                   End Sub))
+            Assert.Equal(New Object() {"sub", "a.txt"}, frm.ListFile.Items.Cast(Of Object)())
+        End Using
+        '次の起動では既定のフォルダを表示する
+        Using frm As New frmMain()
+            frm.Show()
+            Assert.Equal(dir, frm.Text)
+            Assert.Equal(New Object() {"sub", "a.txt"}, frm.ListFile.Items.Cast(Of Object)())
+        End Using
+    End Sub
+
 End Class

@@ -28,4 +28,10 @@ Module TestUtil
         Return count
     End Function
 
+    'リンクをクリックする
+    Sub ClickLink(ByVal link As LinkLabel)
+        GetType(LinkLabel).GetMethod("OnLinkClicked", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance) _
+            .Invoke(link, New Object() {New LinkLabelLinkClickedEventArgs(link.Links(0))})
+    End Sub
+
 End Module
