@@ -3,10 +3,7 @@ Public Class FrmMainTests
     <Fact>
     Public Sub ListsTheFilesOfTheDisplayedFolder()
         Dim dir As String = MakeDir("a.txt", "b.txt")
-        Using frm As New frmMain()
-            frm.Show()
-            frm.m_strExDir = dir
-            frm.ShowFileList()
+        Using frm As frmMain = ShowMain(dir)
             Assert.Equal(New Object() {"a.txt", "b.txt"}, frm.ListFile.Items.Cast(Of Object)())
             Assert.Equal(dir, frm.Text)
         End Using
@@ -15,10 +12,7 @@ Public Class FrmMainTests
     <Fact>
     Public Sub RenamesTheSelectedFile()
         Dim dir As String = MakeDir("a.txt", "b.txt")
-        Using frm As New frmMain()
-            frm.Show()
-            frm.m_strExDir = dir
-            frm.ShowFileList()
+        Using frm As frmMain = ShowMain(dir)
             'ダイアログには c.txt と答え、警告は閉じる
             Dim reply As Action(Of Form) = Sub(dlg)
                                                If TypeOf dlg Is InpNameDlg Then
@@ -45,10 +39,7 @@ Public Class FrmMainTests
     Public Sub ViewOptionsListSubfoldersAndSetTheStartupFolder()
         Dim dir As String = MakeDir("a.txt")
         Directory.CreateDirectory(Path.Combine(dir, "sub"))
-        Using frm As New frmMain()
-            frm.Show()
-            frm.m_strExDir = dir
-            frm.ShowFileList()
+        Using frm As frmMain = ShowMain(dir)
             Assert.Equal(New Object() {"a.txt"}, frm.ListFile.Items.Cast(Of Object)())
             Assert.Equal(1, Answer(frm, AddressOf frm.MenuViewOpt.PerformClick,
                                    Sub(dlg)

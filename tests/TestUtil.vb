@@ -10,6 +10,14 @@ Module TestUtil
         Return dir
     End Function
 
+    'メインウィンドウを Main と同じように作り、指定したフォルダを表示する
+    Function ShowMain(ByVal dir As String) As frmMain
+        ShowMain = New frmMain()
+        ShowMain.Show()
+        ShowMain.m_strExDir = dir
+        ShowMain.ShowFileList()
+    End Function
+
     ' Runs act; each form that opens above owner meanwhile (a dialog or a MsgBox) is handed to reply.
     ' Returns how many were.
     Function Answer(ByVal owner As Form, ByVal act As Action, ByVal reply As Action(Of Form)) As Integer
